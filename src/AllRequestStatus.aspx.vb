@@ -654,4 +654,19 @@ Partial Public Class AllRequestStatus
         End Try
 
     End Sub
+
+    ''' <summary>
+    ''' Hides what the previous selection showed: no view of uxRequestMV is active
+    ''' </summary>
+    Private Sub DisplayNone()
+        uxRequestMV.ActiveViewIndex = -1
+    End Sub
+
+    ''' <summary>
+    ''' Shows another page of the range of cheques, with the same request's details
+    ''' </summary>
+    Protected Sub grdRangeCheckBook_PageIndexChanging(ByVal sender As Object, ByVal e As GridViewPageEventArgs) Handles grdRangeCheckBook.PageIndexChanging
+        grdRangeCheckBook.PageIndex = e.NewPageIndex
+        GetStopPaymentDetails(uxdpRequestId.SelectedValue)
+    End Sub
 End Class

@@ -13,6 +13,7 @@ Namespace ASP
     <System.Runtime.CompilerServices.CompilerGlobalScope>
     Public Class allrequeststatus_aspx
         Inherits Global.AllRequestStatus
+        Implements System.Web.SessionState.IRequiresSessionState
 
         ''' <summary>
         ''' One-time flag for the shared string resource and file-dependency list. It is set only
