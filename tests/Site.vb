@@ -31,6 +31,7 @@ Public Class Site
                 Threading.Thread.Sleep(500)
             Next
         End Using
+        Dispose()
         Throw New TimeoutException("the site did not start")
     End Sub
 
