@@ -90,6 +90,7 @@ Partial Public Class AllRequestStatus
                 ' For showing Details based on RequestTypeId
                 Dim obj1 As New Proxy.RequestClient()
                 Dim ds As DataSet = obj1.GetAllRequestType(uxdpRequestId.SelectedValue)
+                obj1.Close()
 
                 If Not ds.Tables(0) Is Nothing AndAlso ds.Tables(0).Rows.Count > 0 Then
 
@@ -188,7 +189,7 @@ Partial Public Class AllRequestStatus
 
         Dim DView As New StringBuilder()
         Dim cnt As Integer = 1
-        DView.Append("<asp:Panel ID='Panel6' runat='server'><fieldset><legend>Cheque Book Request Details</legend> <div class='main-table'><table style='width: 100%'>")
+        DView.Append("<fieldset><legend>Cheque Book Request Details</legend> <div class='main-table'><table style='width: 100%'>")
         For Each row As DataRow In dschequedetails.Tables(0).Rows
             If cnt Mod 2 = 0 Then
                 If Not row("columname") = "AccountId" AndAlso Not row("columname") = "OrgElementId" AndAlso Not row("columname") = "RequestStatusId" AndAlso Not row("columname") = "A/c Head" Then
@@ -202,7 +203,7 @@ Partial Public Class AllRequestStatus
                 End If
             End If
         Next
-        DView.Append("</fieldset></asp:Panel></div></table>")
+        DView.Append("</table></div></fieldset>")
         uxRequestDetails.Text = DView.ToString()
     End Sub
 
@@ -246,6 +247,7 @@ Partial Public Class AllRequestStatus
             uxlblstartdate.Text = Date.Parse(ds1.Tables(0).Rows(0)(9)).ToString("dd-MMM-yyyy")
             uxlblfundrequeststatus.Text = ds1.Tables(0).Rows(0)(10).ToString()
         End If
+        obj1.Close()
     End Sub
 
     ''' <summary>
@@ -256,6 +258,7 @@ Partial Public Class AllRequestStatus
         uxRequestMV.SetActiveView(uxLoanApplicationView)
         Dim obj1 As New Proxy.RequestClient()
         Dim ds1 As DataSet = obj1.GetLoanDetailsRequest(request_Id)
+        obj1.Close()
         If Not ds1.Tables(0) Is Nothing AndAlso ds1.Tables(0).Rows.Count > 0 Then
             uxlblLoanType.Text = ds1.Tables(0).Rows(0)(0).ToString()
             uxloanAmount.Text = Decimal.Parse(ds1.Tables(0).Rows(0)(1)).ToString("#0.00")
@@ -296,6 +299,7 @@ Partial Public Class AllRequestStatus
             Next
 
             Dim ds3 As DataSet = obj1.GetAccountstatementDetails(request_Id, 0, CInt(ds1.Tables(0).Rows(0)(0).ToString()))
+            obj1.Close()
             If Not ds3.Tables(0) Is Nothing AndAlso ds3.Tables(0).Rows.Count > 0 Then
                 uxlblAccountstatementNumber.Text = accnum
             End If
@@ -315,12 +319,13 @@ Partial Public Class AllRequestStatus
     ''' </summary>
     Public Sub GetStopPaymentDetails(ByVal request_Id As Integer)
 
+        Dim obj1 As Proxy.RequestClient = Nothing
         Try
             uxRequestMV.SetActiveView(uxStopPaymentView)
 
             Dim accid As Integer = 0
             Dim accnum As String = String.Empty
-            Dim obj1 As New Proxy.RequestClient()
+            obj1 = New Proxy.RequestClient()
             Dim ds1 As DataSet = obj1.GetStopPaymentDetails_IBL(request_Id, 0, 0)
             For Each row As DataRow In ds1.Tables(0).Rows
                 If Not (row("AccountId").ToString() Is Nothing) Then
@@ -394,6 +399,8 @@ Partial Public Class AllRequestStatus
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+        Finally
+            If Not obj1 Is Nothing Then obj1.Close()
         End Try
 
     End Sub
@@ -427,6 +434,7 @@ Partial Public Class AllRequestStatus
             Dim accID As Integer
             Dim obj As New Proxy.RequestClient()
             Dim ds1 As DataSet = obj.GetLCAmendmentRequestDetails(request_Id)
+            obj.Close()
             If Not ds1.Tables(0) Is Nothing AndAlso ds1.Tables(0).Rows.Count > 0 Then
                 For Each row As DataRow In ds1.Tables(0).Rows
                     If Not (row("AccountId").ToString() Is Nothing) Then
@@ -469,6 +477,7 @@ Partial Public Class AllRequestStatus
             Dim i As Integer = 0
             Dim obj As New Proxy.RequestClient()
             iblds = obj.getfundtransfer_IBL(Request_Id)
+            obj.Close()
             If Not iblds.Tables(0) Is Nothing AndAlso iblds.Tables(0).Rows.Count > 0 Then
 
                 If CInt(iblds.Tables(0).Rows(0)("FundTransferType")) = 0 Then
@@ -520,6 +529,7 @@ Partial Public Class AllRequestStatus
             uxRequestMV.SetActiveView(uxWireRequestView)
             Dim obj As New Proxy.RequestClient()
             Dim wireds As DataSet = obj.Get_WireTransferDetails(RequestId)
+            obj.Close()
             If Not wireds.Tables(0) Is Nothing AndAlso wireds.Tables(0).Rows.Count > 0 Then
                 For Each row As DataRow In wireds.Tables(0).Rows
                     If Not (row("AccountId").ToString() Is Nothing) Then
@@ -572,6 +582,7 @@ Partial Public Class AllRequestStatus
             uxRequestMV.SetActiveView(uxDepositeApplicationView)
             Dim obj As New Proxy.RequestClient()
             Dim depositeApplicationds As DataSet = obj.GetDepositeApplicationRequest(RequestId)
+            obj.Close()
             If Not depositeApplicationds.Tables(0) Is Nothing AndAlso depositeApplicationds.Tables(0).Rows.Count > 0 Then
 
                 uxDepAccType.Text = depositeApplicationds.Tables(0).Rows(0)("DepositeType")
