@@ -55,7 +55,7 @@ Public Class RequestStatusTests
         Assert.Equal("99.90", browser.Text("uxchequeamount"))
         Assert.Equal("Stop status", browser.Text("uxlblPaymentRequestStatus"))
         Assert.Equal("Stop remark", browser.Text("uxlblspRemarkByBankOfficer"))
-        Assert.False(browser.Shows("grdRangeCheckBook"))
+        Assert.DoesNotContain("grdRangeCheckBook", browser.Html)
     End Sub
 
     <Fact>
@@ -103,7 +103,7 @@ Public Class RequestStatusTests
         Assert.Equal("Inter remark", browser.Text("uxInteRemarks"))
         browser.Choose("307")
         Assert.Equal("No Code Bank", browser.Text("uxInteBank"))
-        Assert.False(browser.Shows("uxIFSCRow"))
+        Assert.DoesNotContain("uxIFSCRow", browser.Html)
     End Sub
 
     <Fact>

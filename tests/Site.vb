@@ -114,8 +114,4 @@ Public Class Browser
         Return Regex.Matches(Html, "<option[^>]*>([^<]*)</option>").Select(Function(m) m.Groups(1).Value).ToArray()
     End Function
 
-    Public Function Shows(ByVal fragment As String) As Boolean
-        Return Html.Contains(fragment)
-    End Function
-
 End Class
