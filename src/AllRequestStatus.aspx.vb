@@ -147,18 +147,15 @@ Partial Public Class AllRequestStatus
     ''' </summary>
     Public Sub GetChequerequest(ByVal request_Id As Integer)
         uxRequestMV.SetActiveView(uxchequereuestView)
-        Dim requestIdText As String = request_Id
 
         Dim obj2 As New Proxy.RequestClient()
-        Dim dschequedetails As DataSet = obj2.GetRequestDetailsByRequestId(requestIdText)
+        Dim dschequedetails As DataSet = obj2.GetRequestDetailsByRequestId(request_Id)
         obj2.Close()
 
         Dim accid As Integer = 0
         Dim accnum As String = String.Empty
         Dim accname As String = String.Empty
 
-
-        Dim orgelementId As String = String.Empty
 
         For Each row As DataRow In dschequedetails.Tables(0).Rows
             If (row("columname").ToString() = "AccountId") Then
@@ -179,7 +176,7 @@ Partial Public Class AllRequestStatus
         For Each row As DataRow In dschequedetails.Tables(0).Rows
             If (row("columname").ToString() = "A/c Number") Then
 
-                row("colvalue") = accnum.ToString()
+                row("colvalue") = accnum
             End If
             If (row("columname").ToString() = "A/c Holder Name") Then
 
@@ -354,7 +351,7 @@ Partial Public Class AllRequestStatus
                     grdRangeCheckBook.DataBind()
                     uxlblchequenumber.Text = String.Empty
                     uxchequebooknumber.Text = String.Empty
-                    uxlblAccountNumber.Text = accnum.ToString()
+                    uxlblAccountNumber.Text = accnum
                     uxchequedate.Text = Date.Parse(ds2.Tables(0).Rows(0)(4)).ToString("dd-MMM-yyyy")
                     uxlblchequeissuedto.Text = ds2.Tables(0).Rows(0)(5).ToString()
                     uxchequeamount.Text = Decimal.Parse(ds2.Tables(0).Rows(0)(6)).ToString("#0.00")
@@ -383,7 +380,7 @@ Partial Public Class AllRequestStatus
                 Else
                     grdRangeCheckBook.Visible = False
                     Dim ds3 As DataSet = obj1.GetStopPaymentDetails_IBL(request_Id, 0, CInt(ds1.Tables(0).Rows(0)(2).ToString()))
-                    uxlblAccountNumber.Text = accnum.ToString()
+                    uxlblAccountNumber.Text = accnum
                     uxlblchequenumber.Text = ds1.Tables(0).Rows(0)(3).ToString()
                     uxchequebooknumber.Text = ds1.Tables(0).Rows(0)(4).ToString()
                     uxchequedate.Text = Date.Parse(ds1.Tables(0).Rows(0)(5)).ToString("dd-MMM-yyyy")
@@ -456,7 +453,7 @@ Partial Public Class AllRequestStatus
 
             End If
 
-            uxlblAccNo.Text = AccNo.ToString()
+            uxlblAccNo.Text = AccNo
             uxlblAmendmentDate.Text = CDate(ds1.Tables(0).Rows(0)("AmendmentDate")).ToString("dd-MMM-yyyy")
             uclblLCNo.Text = ds1.Tables(0).Rows(0)("lcapplicationno")
             uxlblLCRemark.Text = ds1.Tables(0).Rows(0)("RemarkByBankOfficer").ToString()
@@ -473,10 +470,8 @@ Partial Public Class AllRequestStatus
     ''' </summary>
     Public Sub GetFundTransfer_IBL(ByVal Request_Id As Integer)
         Try
-            Dim iblds As New DataSet()
-            Dim i As Integer = 0
             Dim obj As New Proxy.RequestClient()
-            iblds = obj.getfundtransfer_IBL(Request_Id)
+            Dim iblds As DataSet = obj.getfundtransfer_IBL(Request_Id)
             obj.Close()
             If Not iblds.Tables(0) Is Nothing AndAlso iblds.Tables(0).Rows.Count > 0 Then
 
@@ -547,7 +542,7 @@ Partial Public Class AllRequestStatus
                     End If
                 Next
 
-                uxwlblAccountNo.Text = AccNo.ToString()
+                uxwlblAccountNo.Text = AccNo
                 uxwlblAmountofTransfer.Text = wireds.Tables(0).Rows(0)("AmountOfTransfer").ToString()
                 uxwlblBeneficiarysBank.Text = wireds.Tables(0).Rows(0)("BeneficiaryBank").ToString()
                 uxwlblBeneficiaryAccNo.Text = wireds.Tables(0).Rows(0)("BeneficiaryAcNo").ToString()
@@ -578,7 +573,6 @@ Partial Public Class AllRequestStatus
     ''' </summary>
     Private Sub GetDepositeApplicationDetails(ByVal RequestId As Integer)
         Try
-            Dim AccNo As String = String.Empty
             uxRequestMV.SetActiveView(uxDepositeApplicationView)
             Dim obj As New Proxy.RequestClient()
             Dim depositeApplicationds As DataSet = obj.GetDepositeApplicationRequest(RequestId)
