@@ -384,9 +384,7 @@ Namespace ASP
         ''' Copies the current row's Remarks value into the text box when the row is data-bound.
         ''' </summary>
         Public Sub __DataBinding__control21(sender As Object, e As EventArgs)
-            Dim container As IDataItemContainer
             Dim target As TextBox = CType(sender, TextBox)
-            container = CType(CObj(target.BindingContainer), IDataItemContainer)
             ' Page.Eval reads from the data item being bound right now, so this works only during
             ' the grid's row binding. A null or DBNull value gives an empty string rather than an
             ' error. Formatting follows the culture set in InitializeCulture.
