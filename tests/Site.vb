@@ -69,8 +69,7 @@ Public Class Browser
     Public Property Url As Uri
 
     Public Sub Open(ByVal path As String)
-        Dim answer As HttpResponseMessage = client.GetAsync(Site.Address & path).Result
-        Read(answer)
+        Read(client.GetAsync(Site.Address & path).Result)
     End Sub
 
     Public Sub SignIn(ByVal userId As Integer)
